@@ -13,9 +13,11 @@ Partial Public Class FormPoECO
             ' here. Enter and all other keys do nothing.
             Case Keys.Up, Keys.Left
                 TabControlPoECO.SelectedIndex -= 1
+                e.Handled = True
 
             Case Keys.Down, Keys.Right
                 TabControlPoECO.SelectedIndex += 1
+                e.Handled = True
 
             Case Keys.Enter
 

@@ -873,6 +873,7 @@ Partial Class FormPoECO
         Me.ClientSize = New System.Drawing.Size(248, 270)
         Me.Controls.Add(Me.TabControlPoECO)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Menu = Me.MainMenu
         Me.Text = "ポエコ v1.1.0 cf1f1"
