@@ -53,7 +53,8 @@ Public NotInheritable Class PoECOApp
 
     ''' <summary>
     ''' Runs act on the UI thread and answers each message box it shows, in turn, with the button
-    ''' of the next result; gives back each box as "caption|text".
+    ''' captioned with the next result's name (a box past them is closed); gives back each box as
+    ''' "caption|text".
     ''' </summary>
     Public Function Answer(ByVal act As Action, ByVal ParamArray results() As DialogResult) As List(Of String)
         Dim said As New List(Of String)
@@ -67,11 +68,14 @@ Public NotInheritable Class PoECOApp
                     answered.Add(box)
                     said.Add(box.Text & "|" & CStr(box.GetType().GetField("msgbox_text", _
                         BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                    For Each c As Control In box.Controls
-                        Dim b As Button = TryCast(c, Button)
-                        If b IsNot Nothing AndAlso b.DialogResult = results(said.Count - 1) Then b.PerformClick()
-                    Next
-                    If said.Count = results.Length Then timer.Stop()
+                    If said.Count > results.Length Then
+                        box.Close()
+                    Else
+                        For Each c As Control In box.Controls
+                            Dim b As Button = TryCast(c, Button)
+                            If b IsNot Nothing AndAlso b.Text = results(said.Count - 1).ToString() Then b.PerformClick()
+                        Next
+                    End If
                     Exit For
                 Next
             End Sub
@@ -93,7 +97,7 @@ Public NotInheritable Class PoECOApp
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If ui.IsAlive Then Form.BeginInvoke(New Action(AddressOf Form.Close))
+        If Not Form.IsDisposed Then Form.BeginInvoke(New Action(AddressOf Form.Close))
         Assert.True(ui.Join(30000), "FormPoECO did not close")
     End Sub
 End Class
