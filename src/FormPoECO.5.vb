@@ -344,9 +344,10 @@ Partial Public Class FormPoECO
             '
             TextBoxTa7.Text = CType(DoubleX(6), String)
             TextBoxTa6.Text = CType(DoubleX(2), String)
-            ' "x6 " and "Ah" are literal text, and the amount is rounded to a whole number with
-            ' group separators: 11.26 × 6 = 67.56 gives "x6 68Ah".
-            LabelTa12.Text = Format(DoubleX(2) * 6, "x6 #,###Ah")
+            ' "x6 " and "Ah" are literal text, and the amount is rounded to a whole number with no
+            ' group separator, as PoECOHozon saves it between commas: 11.26 × 6 = 67.56 gives
+            ' "x6 68Ah".
+            LabelTa12.Text = Format(DoubleX(2) * 6, "x6 ####Ah")
             ListBoxTa1.Items.Clear()
             ' The per-panel line is listed only for more than one panel; with one panel it would
             ' repeat the same amps.
@@ -398,7 +399,7 @@ Partial Public Class FormPoECO
             '
             TextBoxTa1.Text = CType(DoubleX(6), String)
             TextBoxTa6.Text = CType(DoubleX(3), String)
-            LabelTa12.Text = Format(DoubleX(3) * 6, "x6 #,###Ah")
+            LabelTa12.Text = Format(DoubleX(3) * 6, "x6 ####Ah")
             '
             ListBoxTa1.Items.Clear()
             ListBoxTa1.Items.Add(TextBoxTa7.Text & "W × " & TextBoxTa8.Text & "h = " & CType(DoubleX(0), String) & "Wh/day")

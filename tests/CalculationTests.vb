@@ -55,6 +55,11 @@ Public Class CalculationTests
             Assert.Equal("2.63|11.25|x6 68Ah", app.Get(Function() String.Join("|", f.TextBoxTa1.Text, f.TextBoxTa6.Text, f.LabelTa12.Text)))
             Assert.Equal({"9W × 12h = 108Wh/day", "108Wh/day ÷ 0.8補正 = 135Wh/day",
                 "135Wh/day ÷ 12V = 11.25Ah", "11.25Ah ÷ 4.28Wh/㎡ = 2.63A"}, Steps(app))
+            app.Run(Sub()
+                    f.TextBoxTa7.Text = "200"
+                    f.ButtonTa2.PerformClick()
+                End Sub)
+            Assert.Equal("x6 1500Ah", app.Get(Function() f.LabelTa12.Text))
         End Using
     End Sub
 

@@ -29,6 +29,9 @@ Public Class FileTests
             app.Run(Sub()
                     f.TextBoxTa8.Text = "7"
                     f.TextBoxDen7.Text = "31"
+                    f.MenuItemTaKei.PerformClick()
+                    f.TextBoxTa1.Text = "40"
+                    f.ButtonTa1.PerformClick()
                 End Sub)
             Dim before As String = PoECOApp.SavedXml()
             Dim said = app.Answer(Sub() f.MIPoEHoz.PerformClick(), DialogResult.No)
@@ -38,6 +41,7 @@ Public Class FileTests
         End Using
         Using app As New PoECOApp(PoECOApp.SavedXml())
             Assert.Equal("7", app.Get(Function() app.Form.TextBoxTa8.Text))
+            Assert.Equal("x6 1027Ah|234.79", app.Get(Function() app.Form.LabelTa12.Text & "|" & app.Form.TextBoxTa7.Text))
             Assert.Equal("31", app.Get(Function() app.Form.TextBoxDen7.Text))
         End Using
     End Sub
