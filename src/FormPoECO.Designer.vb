@@ -23,7 +23,7 @@ Partial Class FormPoECO
         Me.MenuItemCla = New System.Windows.Forms.MenuItem()
         Me.MIList = New System.Windows.Forms.MenuItem()
         Me.MenuItemSet1 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.MenuItemHelp = New System.Windows.Forms.MenuItem()
         Me.MenuItemSou = New System.Windows.Forms.MenuItem()
         Me.MI41 = New System.Windows.Forms.MenuItem()
         Me.MenuItemTyo = New System.Windows.Forms.MenuItem()
@@ -145,7 +145,7 @@ Partial Class FormPoECO
         Me.MainMenu.MenuItems.Add(Me.MenuItemIdo)
         Me.MainMenu.MenuItems.Add(Me.MIList)
         Me.MainMenu.MenuItems.Add(Me.MenuItemSet1)
-        Me.MainMenu.MenuItems.Add(Me.MenuItem2)
+        Me.MainMenu.MenuItems.Add(Me.MenuItemHelp)
         Me.MIFile.MenuItems.Add(Me.MIPoEYom)
         Me.MIFile.MenuItems.Add(Me.MIPoEHoz)
         Me.MIFile.MenuItems.Add(Me.MI1)
@@ -180,12 +180,12 @@ Partial Class FormPoECO
         Me.MenuItemCla.Text = "クランプ"
         Me.MIList.Text = "リスト"
         Me.MenuItemSet1.Text = "設定"
-        Me.MenuItem2.MenuItems.Add(Me.MenuItemSou)
-        Me.MenuItem2.MenuItems.Add(Me.MI41)
-        Me.MenuItem2.MenuItems.Add(Me.MenuItemTyo)
-        Me.MenuItem2.MenuItems.Add(Me.MI42)
-        Me.MenuItem2.MenuItems.Add(Me.MIVer)
-        Me.MenuItem2.Text = "ヘルプ"
+        Me.MenuItemHelp.MenuItems.Add(Me.MenuItemSou)
+        Me.MenuItemHelp.MenuItems.Add(Me.MI41)
+        Me.MenuItemHelp.MenuItems.Add(Me.MenuItemTyo)
+        Me.MenuItemHelp.MenuItems.Add(Me.MI42)
+        Me.MenuItemHelp.MenuItems.Add(Me.MIVer)
+        Me.MenuItemHelp.Text = "ヘルプ"
         Me.MenuItemSou.Text = "操作と注意事項"
         Me.MI41.Text = "-"
         Me.MenuItemTyo.Text = "著作権"

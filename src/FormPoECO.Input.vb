@@ -5,7 +5,7 @@ Partial Public Class FormPoECO
 
 #Region " ポエコの入力フォーム "
 
-    Private Sub FormWa_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormPoECO_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         '矢印キーでタブを切り替える
         '--------------------------------------------------------------------
         Select Case e.KeyCode

@@ -60,7 +60,7 @@ Partial Public Class FormPoECO
     Friend WithEvents MIVer As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItemTyo As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItemSou As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemHelp As System.Windows.Forms.MenuItem
     Friend WithEvents MIFile As System.Windows.Forms.MenuItem
     Friend WithEvents LabelTa4 As System.Windows.Forms.Label
     Friend WithEvents LabelDen7 As System.Windows.Forms.Label
