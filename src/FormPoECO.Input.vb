@@ -61,11 +61,11 @@ Partial Public Class FormPoECO
             ' a missing file, bad XML, or fewer than three child elements.
             objXmlDocument.Load(FullFileName)
             ' 設定
-            strInput(0) = CType(objXmlDocument.DocumentElement.FirstChild(), XmlNode).InnerText
+            strInput(0) = objXmlDocument.DocumentElement.FirstChild.InnerText
             ' 太陽計算
-            strInput(1) = CType(objXmlDocument.DocumentElement.FirstChild.NextSibling(), XmlNode).InnerText
+            strInput(1) = objXmlDocument.DocumentElement.FirstChild.NextSibling.InnerText
             ' 電気料二酸化炭素
-            strInput(2) = CType(objXmlDocument.DocumentElement.FirstChild.NextSibling().NextSibling(), XmlNode).InnerText
+            strInput(2) = objXmlDocument.DocumentElement.FirstChild.NextSibling.NextSibling.InnerText
 
         Catch ex As Exception
             Dim str As String
@@ -76,11 +76,11 @@ Partial Public Class FormPoECO
                 "<電気料二酸化炭素>9,12,2.38,71.28,0.037,1.1,22,0.339,x1日=108Wh x30日=3.24kWh</電気料二酸化炭素></ポエコ>"
             objXmlDocument.LoadXml(str)
             ' 設定
-            strInput(0) = CType(objXmlDocument.DocumentElement.FirstChild(), XmlNode).InnerText
+            strInput(0) = objXmlDocument.DocumentElement.FirstChild.InnerText
             ' 太陽計算
-            strInput(1) = CType(objXmlDocument.DocumentElement.FirstChild.NextSibling(), XmlNode).InnerText
+            strInput(1) = objXmlDocument.DocumentElement.FirstChild.NextSibling.InnerText
             ' 電気料二酸化炭素
-            strInput(2) = CType(objXmlDocument.DocumentElement.FirstChild.NextSibling().NextSibling(), XmlNode).InnerText
+            strInput(2) = objXmlDocument.DocumentElement.FirstChild.NextSibling.NextSibling.InnerText
 
             ' Writing the defaults lets the next start find a file. If this save fails, the form
             ' still runs on the in-memory defaults.
@@ -202,13 +202,13 @@ Partial Public Class FormPoECO
             ' nothing is written and the message below is shown.
             objXmlDocument.Load(FullFileName)
             ' 設定
-            Dim objXmlNode As XmlNode = CType(objXmlDocument.DocumentElement.FirstChild(), XmlNode)
+            Dim objXmlNode As XmlNode = objXmlDocument.DocumentElement.FirstChild
             ' Six values are written, but PoECOYomikomi reads only the first four and ignores the
             ' rest.
             objXmlNode.InnerText = SyoSet(0) & "," & SyoSet(1) & "," & SyoSet(2) & "," & SyoSet(3) & "," & _
                 SyoSet(4) & "," & SyoSet(5)
             ' 太陽計算
-            objXmlNode = CType(objXmlDocument.DocumentElement.FirstChild.NextSibling(), XmlNode)
+            objXmlNode = objXmlDocument.DocumentElement.FirstChild.NextSibling
             ' No field may contain a comma. The reader splits on commas and assigns by index, so
             ' one extra comma shifts every later field.
             objXmlNode.InnerText = TextBoxTa1.Text & "," & _
@@ -222,7 +222,7 @@ Partial Public Class FormPoECO
                 TextBoxTa7.Text & "," & _
                 TextBoxTa8.Text
             ' 電気料二酸化炭素
-            objXmlNode = CType(objXmlDocument.DocumentElement.FirstChild.NextSibling().NextSibling(), XmlNode)
+            objXmlNode = objXmlDocument.DocumentElement.FirstChild.NextSibling.NextSibling
             objXmlNode.InnerText = TextBoxDen1.Text & "," & _
                 TextBoxDen2.Text & "," & _
                 TextBoxDen3.Text & "," & _
