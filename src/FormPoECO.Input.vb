@@ -236,8 +236,7 @@ Partial Public Class FormPoECO
             '----------------------------------------------------------------------------------------
             objXmlDocument.Save(FullFileName)
         Catch ex As Exception
-            Dim Ans As MsgBoxResult
-            Ans = MsgBox("ポエコの保存(PoECO1.xml)に失敗しました", MsgBoxStyle.OkOnly, "ポエコ")
+            MsgBox("ポエコの保存(PoECO1.xml)に失敗しました", MsgBoxStyle.OkOnly, "ポエコ")
         End Try
     End Sub
 
@@ -247,7 +246,6 @@ Partial Public Class FormPoECO
     '     戻り値    True= OK  False= No
     '***************************************************************************
     Function TaNyuChk() As Boolean
-        Dim Ans As MsgBoxResult
         Try
             ' Reset on every check so that a True left by an earlier series setup does not add the
             ' series line to a later same-voltage result.
@@ -266,42 +264,42 @@ Partial Public Class FormPoECO
                             ' A non-numeric count throws and ends in the Catch below, which
                             ' returns False.
                             If (CType(TextBoxTa2.Text, Double) Mod 2) <> 0 Then
-                                Ans = MsgBox("２４Ｖのバッテリーは、２の倍数です。", MsgBoxStyle.OkOnly, "ソーラーパネルの枚数")
+                                MsgBox("２４Ｖのバッテリーは、２の倍数です。", MsgBoxStyle.OkOnly, "ソーラーパネルの枚数")
                                 Return False
                             End If
                             V12V24V48Fg = True
 
                         Case "48"
                             If (CType(TextBoxTa2.Text, Double) Mod 4) <> 0 Then
-                                Ans = MsgBox("４８Ｖのバッテリーは、４の倍数です。", MsgBoxStyle.OkOnly, "ソーラーパネルの枚数")
+                                MsgBox("４８Ｖのバッテリーは、４の倍数です。", MsgBoxStyle.OkOnly, "ソーラーパネルの枚数")
                                 Return False
                             End If
                             V12V24V48Fg = True
 
                         Case Else
-                            Ans = MsgBox("？？Ｖのバッテリーは、未対応です。", MsgBoxStyle.OkOnly, "バッテリー？？Ｖ")
+                            MsgBox("？？Ｖのバッテリーは、未対応です。", MsgBoxStyle.OkOnly, "バッテリー？？Ｖ")
                             Return False
                     End Select
                 Case "24"
                     Select Case TextBoxTa5.Text
                         Case "12"
-                            Ans = MsgBox("本ソフトはパネル２４Ｖ、バッテリー１２Ｖには未対応です。", MsgBoxStyle.OkOnly, "未対応エラー")
+                            MsgBox("本ソフトはパネル２４Ｖ、バッテリー１２Ｖには未対応です。", MsgBoxStyle.OkOnly, "未対応エラー")
                             Return False
                         Case "24"
                         Case "48"
                             If (CType(TextBoxTa2.Text, Double) Mod 2) <> 0 Then
-                                Ans = MsgBox("４８Ｖのバッテリーは、２の倍数です。", MsgBoxStyle.OkOnly, "ソーラーパネルの枚数")
+                                MsgBox("４８Ｖのバッテリーは、２の倍数です。", MsgBoxStyle.OkOnly, "ソーラーパネルの枚数")
                                 Return False
                             End If
                             V12V24V48Fg = True
 
                         Case Else
-                            Ans = MsgBox("？？Ｖのバッテリーは、未対応です。", MsgBoxStyle.OkOnly, "バッテリー？？Ｖ")
+                            MsgBox("？？Ｖのバッテリーは、未対応です。", MsgBoxStyle.OkOnly, "バッテリー？？Ｖ")
                             Return False
                     End Select
 
                 Case Else
-                    Ans = MsgBox("？？Ｖのソーラーパネルは、未対応です。", MsgBoxStyle.OkOnly, "ソーラーパネル？？Ｖ")
+                    MsgBox("？？Ｖのソーラーパネルは、未対応です。", MsgBoxStyle.OkOnly, "ソーラーパネル？？Ｖ")
                     Return False
             End Select
             Return True
@@ -317,7 +315,6 @@ Partial Public Class FormPoECO
     '       戻り値  ：
     '***************************************************************************
     Private Sub ButtonTa1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTa1.Click
-        Dim Ans As MsgBoxResult
         Dim DoubleX(6) As Double
         Try
             If TaNyuChk() = False Then Exit Sub
@@ -366,7 +363,7 @@ Partial Public Class FormPoECO
             ListBoxTa1.TopIndex = 0
 
         Catch ex As Exception
-            Ans = MsgBox(ex.Message)
+            MsgBox(ex.Message)
             Exit Sub
         End Try
     End Sub
@@ -377,7 +374,6 @@ Partial Public Class FormPoECO
     '       戻り値  ：
     '***************************************************************************
     Private Sub ButtonTa2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTa2.Click
-        Dim Ans As MsgBoxResult
         Dim DoubleX(6) As Double
         Try
             If TaNyuChk() = False Then Exit Sub
@@ -418,7 +414,7 @@ Partial Public Class FormPoECO
             ListBoxTa1.TopIndex = 0
 
         Catch ex As Exception
-            Ans = MsgBox(ex.Message)
+            MsgBox(ex.Message)
             Exit Sub
         End Try
     End Sub
@@ -429,7 +425,6 @@ Partial Public Class FormPoECO
     '       戻り値  ：
     '***************************************************************************
     Private Sub ButtonDen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDen1.Click
-        Dim Ans As MsgBoxResult
         Dim DoubleX(5) As Double
         Try
             'Ｗ x 個数
@@ -453,7 +448,7 @@ Partial Public Class FormPoECO
                 "Wh  x30日=" & CType(Math.Round((DoubleX(0) * 30 / 1000), 2), String) & "kWh"
 
         Catch ex As Exception
-            Ans = MsgBox(ex.Message)
+            MsgBox(ex.Message)
             Exit Sub
         End Try
     End Sub

@@ -46,8 +46,6 @@ Partial Public Class FormPoECO
             Case "著作権"
                 Me.TabControlPoECO.SelectedIndex = 10
             Case "リスト"
-                Dim ResultMsgBoxstring As MsgBoxResult
-
                 ' DisplyFg chooses between two layout sets, one 232 pixels wide and one 312 pixels
                 ' wide. Each set's coordinates must stay inside the width it is built for.
                 If DisplyFg Then
@@ -105,7 +103,7 @@ Partial Public Class FormPoECO
                         ' Only pages 2, 4, 5, 6 and 7 have a resizable list or text area. Every
                         ' other page gets this notice.
                         Case Else
-                            ResultMsgBoxstring = MsgBox("このページでは使用できません", _
+                            MsgBox("このページでは使用できません", _
                                 MsgBoxStyle.OKOnly, "説明")
                     End Select
                 Else
@@ -156,47 +154,45 @@ Partial Public Class FormPoECO
                                 Me.TextBoxCla1.Size = New System.Drawing.Size(312, 64)
                             End If
                         Case Else
-                            ResultMsgBoxstring = MsgBox("このページでは使用できません", _
+                            MsgBox("このページでは使用できません", _
                             MsgBoxStyle.OKOnly, "説明")
                     End Select
                 End If
 
             Case "ポエコの読込(PoECO1.xml)"
-                Dim ResultMsgBoxstring As MsgBoxResult
+                Dim ResultMsgBox As MsgBoxResult
 
-                ResultMsgBoxstring = MsgBox("PoECO1.xmlを読込みます", _
+                ResultMsgBox = MsgBox("PoECO1.xmlを読込みます", _
                             MsgBoxStyle.YesNo, "ポエコ")
 
                 ' Loading or saving runs only on Yes. No or closing the box leaves the current
                 ' values untouched.
-                If ResultMsgBoxstring = MsgBoxResult.Yes Then
+                If ResultMsgBox = MsgBoxResult.Yes Then
                     PoECOYomikomi()
                 End If
             Case "ポエコの保存(PoECO1.xml)"
 
-                Dim ResultMsgBoxstring As MsgBoxResult
+                Dim ResultMsgBox As MsgBoxResult
 
-                ResultMsgBoxstring = MsgBox("PoECO1.xmlを保存します", _
+                ResultMsgBox = MsgBox("PoECO1.xmlを保存します", _
                             MsgBoxStyle.YesNo, "ポエコ")
 
-                If ResultMsgBoxstring = MsgBoxResult.Yes Then
+                If ResultMsgBox = MsgBoxResult.Yes Then
                     PoECOHozon()
                 End If
 
             Case "終了"
-                Dim ResultMsgBoxstring As MsgBoxResult
+                Dim ResultMsgBox As MsgBoxResult
 
-                ResultMsgBoxstring = MsgBox("ポエコを終了します", _
+                ResultMsgBox = MsgBox("ポエコを終了します", _
                             MsgBoxStyle.YesNo, "ポエコ")
 
-                If ResultMsgBoxstring = MsgBoxResult.Yes Then
+                If ResultMsgBox = MsgBoxResult.Yes Then
                     Me.Close()
                 End If
 
             Case "バージョン情報"
-                Dim ResultMsgBoxstring As MsgBoxResult
-
-                ResultMsgBoxstring = MsgBox( _
+                MsgBox( _
                     "ポエコ v1.1.0 cf1f1" & ControlChars.CrLf & _
                     "作成 2009年04月06日" & ControlChars.CrLf & _
                     ".NET Compact Framework 1.*版" & ControlChars.CrLf & _
